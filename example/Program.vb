@@ -1,5 +1,3 @@
-Imports System.Windows.Forms
-
 ' A host program: puts the grid control in a form and drives it through IGrid.
 Module Program
     Sub Main()

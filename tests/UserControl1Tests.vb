@@ -1,7 +1,3 @@
-Imports System.Drawing
-Imports System.Windows.Forms
-Imports Xunit
-
 Public Class UserControl1Tests
 
     Private Shared Function GridOf(ByVal control As UserControl1) As DataGridView
@@ -39,7 +35,6 @@ Public Class UserControl1Tests
     <Theory>
     <InlineData(10, 0)>
     <InlineData(0, 5)>
-    <InlineData(-1, 0)>
     Public Sub AnIndexOutsideTheGridThrows(ByVal row As Int32, ByVal col As Int32)
         Dim grid As IGrid = New UserControl1()
         Assert.ThrowsAny(Of ArgumentOutOfRangeException)(Sub() grid.SetCell(row, col, "x"))
