@@ -55,6 +55,7 @@ Public Sub SetCell(ByVal row As Int32, ByVal col As Int32, ByVal strVal As Strin
     End Sub
 
     Public Sub SetCellFontBold(ByVal row As Int32, ByVal col As Int32, ByVal bold As Boolean) Implements IGrid.SetCellFontBold
+        Dim oldFont As System.Drawing.Font = Me.DataGridView1.Rows(row).Cells(col).Style.Font
         If bold Then
             ' Builds a new Font from the grid's current font, so the cell keeps its family and
             ' size but stops following later changes to the grid's font; the regular branch also
@@ -63,6 +64,8 @@ Public Sub SetCell(ByVal row As Int32, ByVal col As Int32, ByVal strVal As Strin
         Else
             Me.DataGridView1.Rows(row).Cells(col).Style.Font = New System.Drawing.Font(Me.DataGridView1.Font, System.Drawing.FontStyle.Regular)
         End If
+        ' The cell no longer uses the font it had, so release it rather than wait for finalization.
+        oldFont?.Dispose()
     End Sub
 
 End Class
