@@ -24,7 +24,7 @@ Partial Public Class UserControl1
         Me.DataGridView1.Rows.Add(9)
     End Sub
 
-Public Sub SetCell(ByVal row As Int32, ByVal col As Int32, ByVal strVal As String) Implements IGrid.SetCell
+    Public Sub SetCell(ByVal row As Int32, ByVal col As Int32, ByVal strVal As String) Implements IGrid.SetCell
         Me.DataGridView1.Rows(row).Cells(col).Value = strVal
 
     End Sub
